@@ -26,11 +26,27 @@ Namespace SymbolFactoryNetEngine
 
     Public Class Band
 
-        Public DiscreteValue As Boolean
+        Friend ReadOnly IntBreakpoint As Integer
+        Friend ReadOnly Color As Color
+        ' The control that holds this band, repainted when DiscreteValue changes.
+        Friend Owner As Control
+        Private discrete As Boolean
 
         Public Sub New(ByVal breakpoint As Double, ByVal intBreakpoint As Integer, ByVal discreteValue As Boolean, ByVal style As BandStyleOptions, ByVal color As Color, ByVal name As String)
+            Me.IntBreakpoint = intBreakpoint
+            Me.Color = color
             Me.DiscreteValue = discreteValue
         End Sub
+
+        Public Property DiscreteValue As Boolean
+            Get
+                Return discrete
+            End Get
+            Set(ByVal value As Boolean)
+                discrete = value
+                If Owner IsNot Nothing Then Owner.Invalidate()
+            End Set
+        End Property
 
     End Class
 
