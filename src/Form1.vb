@@ -103,7 +103,7 @@ Public Class Form1
         ' Pixels moved per trackbar step, so the maximum value puts the truck's right edge at the
         ' form's outer width. A form 640 pixels wide gives (640 - 136 - 8) / 100 = 4.96. Maximum
         ' must exceed Minimum.
-        DistanceMultiplier = CType(Distance, Double) / CType((trackbarTruck.Maximum - trackbarTruck.Minimum), Double)
+        DistanceMultiplier = Distance / (trackbarTruck.Maximum - trackbarTruck.Minimum)
 
         ' Setting Value in code does not raise Scroll, so the truck does not move here.
         trackbarTruck.Value = 0
